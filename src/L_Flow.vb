@@ -255,22 +255,24 @@ Public Class L_Flow
             ' bar as (Q/Kv)² × density/1000, then times 100000/(ρ·g) to get metres. Example: Q =
             ' 10 m3/h, Kv = 20 and water give 0.25 bar, which is 2.548 m.
             If ValorKv > 0 Then
-                PCargaAccesorio = (UdsConversion_Caudal(Q.Text, ComboBox1.Text, "m3/h") ^ 2 / ValorKv ^ 2) * (UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3") * Longitud / 1000) * (100000 / (Densidad.Text * 9.81))
+                PCargaAccesorio = (UdsConversion_Caudal(Q.Text, ComboBox1.Text, "m3/h") ^ 2 / ValorKv ^ 2) * (UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3") * Longitud / 1000) * (100000 / (UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3") * 9.81))
             End If
 
 
             DataGridView1.Rows(conta).Cells(5).Value = FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(PCargaAccesorio, 4)
             PCargaTotalAccesorios = PCargaTotalAccesorios + PCargaAccesorio
-            ' K and Kv are cleared for each row. A manual row with empty cells does not assign
-            ' them, so without this it would reuse the previous row's values.
+            ' K, Kv and the loss are cleared for each row. A manual row with empty cells, or the
+            ' new-row placeholder, does not assign them, so without this it would reuse the previous
+            ' row's values.
             KFactor = 0
             ValorKv = 0
+            PCargaAccesorio = 0
 
         Next
         PCargaAccesorios.Text = FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(PCargaTotalAccesorios, 4)
         ' Metres of head × g × ρ gives Pa, which is then converted to the unit chosen in
         ' ComboBox5.
-        Label18.Text = FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(UdsConversion_Presion(PCargaTotalAccesorios * 9.81 * Densidad.Text, "Pa", ComboBox5.Text), 4)
+        Label18.Text = FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(UdsConversion_Presion(PCargaTotalAccesorios * 9.81 * UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3"), "Pa", ComboBox5.Text), 4)
 
         Public_PCargaAccesorios = PCargaTotalAccesorios
 
