@@ -3,6 +3,9 @@
 ''' </summary>
 Public Class Rugosidades
 
+    ''' <summary>
+    ''' Load runs at every ShowDialog of the same form, hence the Clear.
+    ''' </summary>
     Private Sub Rugosidades_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DataGridView1.Rows.Clear()
         DataGridView1.Rows.Add("Drawn tubing (copper, brass, glass, PVC)", 0.0015)

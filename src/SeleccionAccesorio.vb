@@ -3,7 +3,14 @@
 ''' </summary>
 Public Class SeleccionAccesorio
 
+    ''' <summary>
+    ''' Load runs at every ShowDialog of the same form, so each opening starts from the defaults.
+    ''' </summary>
     Private Sub SeleccionAccesorio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Cantidad.Text = "1"
+        Descripcion.Text = ""
+        FactorK.Text = ""
+        Kv.Text = ""
         DataGridView1.Rows.Clear()
         For conta As Integer = 0 To CatalogoAccesorios.GetUpperBound(0)
             DataGridView1.Rows.Add(CatalogoAccesorios(conta, 0), CatalogoAccesorios(conta, 1))

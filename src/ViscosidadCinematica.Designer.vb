@@ -71,7 +71,7 @@ Partial Class ViscosidadCinematica
         Me.Controls.Add(Me.Vcinematica)
         Me.Controls.Add(Me.Label1)
         Me.Name = "ViscosidadCinematica"
-        Me.Text = "Dynamic Viscosity from Cinematic Viscosity"
+        Me.Text = "Cinematic Viscosity"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
