@@ -16,14 +16,17 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property AxisY As New Axis
     End Class
 
+    Public Class DataPoint
+        Public Property XValue As Double
+        Public Property YValues As Double()
+    End Class
+
     Public Class DataPointCollection
-        Friend ReadOnly X As New List(Of Double)
-        Friend ReadOnly Y As New List(Of Double)
+        Inherits ObjectModel.Collection(Of DataPoint)
 
         Public Function AddXY(ByVal xValue As Double, ByVal yValue As Double) As Integer
-            X.Add(xValue)
-            Y.Add(yValue)
-            Return X.Count - 1
+            Add(New DataPoint With {.XValue = xValue, .YValues = {yValue}})
+            Return Count - 1
         End Function
     End Class
 
@@ -52,11 +55,12 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 e.Graphics.DrawString(ChartAreas(0).AxisY.Title, Font, Brushes.Black, 5, 2)
             End If
             For Each Serie As Charting.Series In Series
-                Dim X As List(Of Double) = Serie.Points.X, Y As List(Of Double) = Serie.Points.Y
-                If X.Count < 2 Then Continue For
+                Dim X() As Double = Serie.Points.Select(Function(p) p.XValue).ToArray()
+                Dim Y() As Double = Serie.Points.Select(Function(p) p.YValues(0)).ToArray()
+                If X.Length < 2 Then Continue For
                 Dim xMin As Double = X.Min, xMax As Double = X.Max, yMin As Double = Y.Min, yMax As Double = Y.Max
-                Dim Puntos(X.Count - 1) As PointF
-                For i As Integer = 0 To X.Count - 1
+                Dim Puntos(X.Length - 1) As PointF
+                For i As Integer = 0 To X.Length - 1
                     Puntos(i) = New PointF(Marco.Left + Escala(X(i), xMin, xMax) * Marco.Width, Marco.Bottom - Escala(Y(i), yMin, yMax) * Marco.Height)
                 Next
                 e.Graphics.DrawLines(Pens.Blue, Puntos)
