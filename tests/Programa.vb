@@ -16,8 +16,7 @@ Public NotInheritable Class Programa
         Dim Listo As New ManualResetEvent(False)
         Dim Ui As New Thread(Sub()
                                  Marshal = New Control()
-                                 Marshal.CreateControl()
-                                 Dim Manejador As IntPtr = Marshal.Handle
+                                 Dim Manejador As IntPtr = Marshal.Handle 'Invoke needs the handle
                                  Listo.Set()
                                  System.Windows.Forms.Application.Run()
                              End Sub)
