@@ -78,7 +78,7 @@ Public Class L_Flow
         End If
 
         'Ojo. En rigor la formula es Vcin = Vdin / dens. La Viscosidad cinemática es la viscosidad dinámica dividida entre la densidad.
-        Vcin = Vdin / dens 'Viscosidad cinemática (m2/sg). Viscosidad dinámica (kg/ms = Pa·s) suele utilizarse en unidades.
+        If dens > 0 Then Vcin = Vdin / dens 'Viscosidad cinemática (m2/sg). Viscosidad dinámica (kg/ms = Pa·s) suele utilizarse en unidades.
         TipoFlujo.Text = ""
         TipoFlujo.ForeColor = Color.Black
         If Vcin > 0 And V > 0 And diametro > 0 Then 'para calcular el flujo consideramos la viscosidad cinemática       
@@ -210,8 +210,11 @@ Public Class L_Flow
         Dim PCargaAccesorio As Double
         Dim PCargaTotalAccesorios As Double
 
-        ' Any runtime error, such as an empty Q or Diametro, jumps to the end. The totals and
-        ' Public_PCargaAccesorios then keep their previous values instead of being recalculated.
+        ' The totals are cleared first. Any runtime error, such as an empty Q or Diametro, jumps
+        ' to the end, so they stay empty instead of keeping their previous values.
+        PCargaAccesorios.Text = ""
+        Label18.Text = ""
+        Public_PCargaAccesorios = 0
         On Error GoTo salir
 
         Dim conta, NumRegistros As Integer

@@ -25,8 +25,8 @@ Public Class SeleccionLiquido
         DataGridView1.Rows.Add("Water 90ºC", 315 * 10 ^ -6, 965.3)
         DataGridView1.Rows.Add("Water 100ºC", 282 * 10 ^ -6, 958.4)
         DataGridView1.Rows.Add("Benzene 20ºC", 653 * 10 ^ -6, 879)
-        ' Scaled by 10 ^ -3, not 10 ^ -6: 17.8 * 10 ^ -3 is 0.0178 Pa·s.
-        DataGridView1.Rows.Add("Glycerin 20ºC", 17.8 * 10 ^ -3, 1261)
+        ' Scaled by 10 ^ -3, not 10 ^ -6: 1412 * 10 ^ -3 is 1.412 Pa·s.
+        DataGridView1.Rows.Add("Glycerin 20ºC", 1412 * 10 ^ -3, 1261)
         DataGridView1.Rows.Add("Heptane 20ºC", 409 * 10 ^ -6, 684)
         DataGridView1.Rows.Add("Hexane 20ºC", 320 * 10 ^ -6, 658)
         DataGridView1.Rows.Add("n-Pentane 20ºC", 226 * 10 ^ -6, 626)

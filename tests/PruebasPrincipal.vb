@@ -106,6 +106,13 @@ Public Class PruebasPrincipal
                               Assert.Equal(0.001002, CDbl(Principal.ViscosidadDinamica.Text), 12)
                               Assert.Equal("kg/m3", Principal.ComboBox2.Text)
                               Assert.Equal("Pa·s", Principal.UdsViscosidadDinamica.Text)
+
+                              Principal.Button1.PerformClick()
+                              Liquidos = Programa.Formularios.SeleccionLiquido
+                              Liquidos.DataGridView1.CurrentCell = Liquidos.DataGridView1.Rows(15).Cells(0)
+                              Liquidos.Button1.PerformClick()
+                              Assert.Equal("1261", Principal.Densidad.Text)
+                              Assert.Equal(1.412, CDbl(Principal.ViscosidadDinamica.Text), 6)
                           End Sub)
     End Sub
 
