@@ -133,7 +133,7 @@ Public Class L_Flow
 
         End If
 
-        If Public_diametro <> 0 And Public_diametro <> 0 And dens <> 0 And Public_V <> 0 Then
+        If Public_diametro <> 0 And dens <> 0 And Public_V <> 0 Then
             If diametro <> 0 Then PCargaMetro = FUNCION_Pcarga_metro(Public_ffriccion, Public_diametro, dens, Public_V)
             Label9.Text = UdsConversion_Presion(FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(PCargaMetro, 5), "mbar", UdsPresion.Text)
             ' mbar × 100 is Pa, and Pa/(ρ·g) is metres of liquid column. Example: 10 mbar per
@@ -178,7 +178,7 @@ Public Class L_Flow
 
             If IsNumeric(Longitud.Text) And IsNumeric(PCargaMetro) And dens > 0.0001 Then
                 ValorLongitud = CDbl(Longitud.Text)
-                PCargaLongitud_m = CDbl(ValorLongitud) * PCargaMetro 'pérdida de carga en la longitud de tubería  recta en metros.
+                PCargaLongitud_m = ValorLongitud * PCargaMetro 'pérdida de carga en la longitud de tubería  recta en metros.
                 PCargaLongitud_m = (PCargaLongitud_m) * 100 / (dens * 9.80665)
             End If
 
@@ -204,7 +204,7 @@ Public Class L_Flow
     Public Function Calcular_Accesorios()
 
 
-        Dim Longitud As Double
+        Dim CantidadAccesorio As Double
         Dim KFactor, ValorKv As Double
         Dim CodAccesorio As Integer
         Dim PCargaAccesorio As Double
@@ -226,7 +226,7 @@ Public Class L_Flow
             If CStr(DataGridView1.Rows(conta).Cells(0).Value) > "" Then CodAccesorio = DataGridView1.Rows(conta).Cells(0).Value Else CodAccesorio = 0
             ' Cell 2 is the Qty column. Its value multiplies the single-fitting loss below. The
             ' blank new-row placeholder reads as 0, so it adds nothing.
-            Longitud = DataGridView1.Rows(conta).Cells(2).Value
+            CantidadAccesorio = DataGridView1.Rows(conta).Cells(2).Value
             Dim VelocidadAccesorio As Double
             VelocidadAccesorio = FUNCION_VELOCIDAD(Diametro.Text, UdsConversion_Caudal(Q.Text, ComboBox1.Text, "m3/h"))
 
@@ -250,7 +250,7 @@ Public Class L_Flow
             ' Head loss is K·v²/(2g) for each fitting, times the quantity. Example: K = 0.5 at 2
             ' m/s gives 0.5·4/19.62 = 0.102 m per fitting.
             If KFactor > 0 Then
-                PCargaAccesorio = KFactor * VelocidadAccesorio ^ 2 / (2 * 9.81) * Longitud
+                PCargaAccesorio = KFactor * VelocidadAccesorio ^ 2 / (2 * 9.81) * CantidadAccesorio
             End If
 
 
@@ -258,7 +258,7 @@ Public Class L_Flow
             ' bar as (Q/Kv)² × density/1000, then times 100000/(ρ·g) to get metres. Example: Q =
             ' 10 m3/h, Kv = 20 and water give 0.25 bar, which is 2.548 m.
             If ValorKv > 0 Then
-                PCargaAccesorio = (UdsConversion_Caudal(Q.Text, ComboBox1.Text, "m3/h") ^ 2 / ValorKv ^ 2) * (UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3") * Longitud / 1000) * (100000 / (UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3") * 9.81))
+                PCargaAccesorio = (UdsConversion_Caudal(Q.Text, ComboBox1.Text, "m3/h") ^ 2 / ValorKv ^ 2) * (UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3") * CantidadAccesorio / 1000) * (100000 / (UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3") * 9.81))
             End If
 
 
@@ -357,7 +357,6 @@ salir:
         End If
 
         Dim coma As String = ","
-        Dim punto As String = "."
 
         ' Either separator key is turned into the current culture's decimal separator, so CDbl
         ' parses the text under that culture.
@@ -680,7 +679,6 @@ salir:
         End If
 
         Dim coma As String = ","
-        Dim punto As String = "."
 
         coma = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
 
