@@ -1,5 +1,5 @@
 ''' <summary>
-''' The rules the jobs rest on: unit conversions, rounding and the friction factors.
+''' The rules the calculations rest on: unit conversions, rounding and the friction factors.
 ''' </summary>
 Public Class PruebasFunciones
 

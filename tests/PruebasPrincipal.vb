@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The jobs of the main window: start, straight pipe, transition zone, liquids, elevation and
+''' The main window: start, straight pipe, transition zone, liquids, elevation and
 ''' total, reset and About.
 ''' </summary>
 Public Class PruebasPrincipal
